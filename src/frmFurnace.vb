@@ -16,6 +16,7 @@ Public Class frmFurnace
         Dim tmpImage As Image = New Bitmap(picFurnace.Size.Width, picFurnace.Size.Height)
 
         picFurnace.DrawToBitmap(tmpImage, picFurnace.DisplayRectangle)
+        frmMain.DrawChildrenToBitmap(picFurnace, tmpImage, Point.Empty)
         ' NumericUpDown.Value throws if the size is outside the control's Minimum or Maximum.
         frmSetSize.nudHeight.Value = picFurnace.Height
         frmSetSize.nudWidth.Value = picFurnace.Width

@@ -10,7 +10,7 @@ Public Class frmLittleLook
         Me.Close()
     End Sub
 
-    Private Sub btnBackground_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBackground.Click
+    Private Sub btnBackground_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBackground.Click, picCrafingTable.Click
         frmMain.ofdImg.FileName = ""
         picCrafingTable.Image = frmMain.OpenImageWithSize(picCrafingTable.Width, picCrafingTable.Height)
     End Sub
@@ -40,6 +40,7 @@ Public Class frmLittleLook
         Dim img As Image
         img = New Bitmap(picCrafingTable.Size.Width, picCrafingTable.Size.Height)
         picCrafingTable.DrawToBitmap(img, picCrafingTable.DisplayRectangle)
+        frmMain.DrawChildrenToBitmap(picCrafingTable, img, Point.Empty)
         If frmMain.sfdImg.ShowDialog = Windows.Forms.DialogResult.OK Then
             img.Save(frmMain.sfdImg.FileName)
         End If

@@ -64,6 +64,7 @@ Partial Class frmMain
         Me.btnBackground = New System.Windows.Forms.Button()
         Me.cmsLook = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.tsmiFurnace = New System.Windows.Forms.ToolStripMenuItem()
+        Me.tsmiLittleLook = New System.Windows.Forms.ToolStripMenuItem()
         Me.numItemCount = New System.Windows.Forms.NumericUpDown()
         CType(Me.picCrafingTable, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.cms1.SuspendLayout()
@@ -381,15 +382,21 @@ Partial Class frmMain
         '
         'cmsLook
         '
-        Me.cmsLook.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmiFurnace})
+        Me.cmsLook.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmiFurnace, Me.tsmiLittleLook})
         Me.cmsLook.Name = "cmsLook"
-        Me.cmsLook.Size = New System.Drawing.Size(117, 26)
+        Me.cmsLook.Size = New System.Drawing.Size(117, 48)
         '
         'tsmiFurnace
         '
         Me.tsmiFurnace.Name = "tsmiFurnace"
         Me.tsmiFurnace.Size = New System.Drawing.Size(116, 22)
         Me.tsmiFurnace.Text = "Furnace"
+        '
+        'tsmiLittleLook
+        '
+        Me.tsmiLittleLook.Name = "tsmiLittleLook"
+        Me.tsmiLittleLook.Size = New System.Drawing.Size(116, 22)
+        Me.tsmiLittleLook.Text = "Little"
         '
         'numItemCount
         '
@@ -482,6 +489,7 @@ Partial Class frmMain
     Friend WithEvents btnBackground As System.Windows.Forms.Button
     Friend WithEvents cmsLook As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents tsmiFurnace As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiLittleLook As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents numItemCount As System.Windows.Forms.NumericUpDown
     Friend WithEvents lblGray As System.Windows.Forms.Label
     Friend WithEvents lblWhite As System.Windows.Forms.Label

@@ -51,6 +51,21 @@ Public Class frmMain
     End Function
 
     ''' <summary>
+    ''' Draw the children of a control, such as the slots, into a bitmap the control was drawn into.
+    ''' Mono's DrawToBitmap draws the control alone, without its children.
+    ''' </summary>
+    ''' <param name="parent">The control whose children are drawn.</param>
+    ''' <param name="bitmap">The bitmap to draw into.</param>
+    ''' <param name="origin">Where the parent's top left corner is in the bitmap.</param>
+    Public Sub DrawChildrenToBitmap(ByVal parent As Control, ByVal bitmap As Bitmap, ByVal origin As Point)
+        For Each child As Control In parent.Controls
+            Dim bounds As New Rectangle(origin.X + child.Left, origin.Y + child.Top, child.Width, child.Height)
+            child.DrawToBitmap(bitmap, bounds)
+            DrawChildrenToBitmap(child, bitmap, bounds.Location)
+        Next
+    End Sub
+
+    ''' <summary>
     ''' TASK: Set the background to nothing.
     ''' </summary>
     ''' <param name="panel">The panel to remove the background from.</param>
@@ -106,6 +121,7 @@ Public Class frmMain
 
         numItemCount.Visible = False
         picCrafingTable.DrawToBitmap(Answer, picCrafingTable.DisplayRectangle)
+        DrawChildrenToBitmap(picCrafingTable, Answer, Point.Empty)
         ' The dialog starts at the current size, so accepting it unchanged saves at 1:1.
         frmSetSize.nudHeight.Value = picCrafingTable.Height
         frmSetSize.nudWidth.Value = picCrafingTable.Width
@@ -180,6 +196,11 @@ Public Class frmMain
 
     Private Sub tsmiFurnaceLook_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmiFurnace.Click
         frmFurnace.Show()
+        Me.Close()
+    End Sub
+
+    Private Sub tsmiLittleLook_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmiLittleLook.Click
+        frmLittleLook.Show()
         Me.Close()
     End Sub
 #End Region

@@ -1,0 +1,3 @@
+Public Class frmSetSize
+
+End Class
