@@ -23,16 +23,21 @@ Public Class CraftingTableTests
         Dim look As New Timer With {.Interval = 100}
         AddHandler look.Tick,
             Sub()
-                look.Stop()
-                Dim opened = MyProject.Forms.frmMain
-                seen.Add(opened.Visible & " " & opened.picCrafingTable.Controls.Count & " " & opened.ClientSize.ToString())
-                opened.tsmiFurnace.PerformClick()
-                seen.Add(String.Join(",", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.Name)))
-                MyProject.Forms.frmFurnace.Close()
+                If seen.Count = 0 Then
+                    Dim opened = MyProject.Forms.frmMain
+                    seen.Add(opened.Visible & " " & opened.picCrafingTable.Controls.Count & " " & opened.ClientSize.ToString())
+                    opened.tsmiFurnace.PerformClick()
+                Else
+                    ' The program still runs after the first window closed.
+                    look.Stop()
+                    seen.Add(String.Join(",", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.Name)))
+                    MyProject.Forms.frmFurnace.Close()
+                End If
             End Sub
         look.Start()
 
         Call New MyApplication().Run(New String() {})
+        look.Dispose()
 
         Assert.Equal({"True 10 {Width=348, Height=197}", "frmFurnace"}, seen)
         Assert.Empty(Application.OpenForms)

@@ -39,7 +39,7 @@ Public MustInherit Class FormTest
 
     Private Shared Sub Clock_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Clock.Tick
         Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
-        If dialog Is Nothing OrElse Steps.Count = 0 Then Return
+        If dialog Is Nothing Then Return
         ' A dialog is answered on the tick after it is first seen: Mono's file dialog deadlocks
         ' when closed while it still draws the folder's thumbnails.
         If dialog IsNot Seen Then
@@ -47,7 +47,16 @@ Public MustInherit Class FormTest
             Return
         End If
         Seen = Nothing
-        Steps.Dequeue()(dialog)
+        ' A dialog that the test does not expect is closed, so the test fails and does not wait.
+        ' The answer runs after this tick, so that a dialog it opens is answered in turn.
+        Dim answerStep = If(Steps.Count = 0, Sub(unexpected As Form) unexpected.Close(), Steps.Dequeue())
+        dialog.BeginInvoke(Sub()
+                               Try
+                                   answerStep(dialog)
+                               Catch ex As Exception
+                                   dialog.Close()
+                               End Try
+                           End Sub)
     End Sub
 
     ''' <summary>Types a file name where a file dialog asks for one, and accepts.</summary>

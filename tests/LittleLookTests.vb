@@ -50,6 +50,8 @@ Public Class LittleLookTests
             Assert.Equal(New Size(232, 108), picture.Size)
             Assert.Equal(Color.Red.ToArgb(), picture.GetPixel(2, 2).ToArgb())
             Assert.Equal(Color.Blue.ToArgb(), picture.GetPixel(4, 2).ToArgb())
+            ' The new background's last pixel.
+            Assert.Equal(Color.Red.ToArgb(), picture.GetPixel(231, 107).ToArgb())
         End Using
     End Sub
 End Class
