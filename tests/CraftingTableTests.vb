@@ -89,10 +89,7 @@ Public Class CraftingTableTests
         For Each slot In Slots
             Drop(slot, Item)
         Next
-        For Each slot In Slots
-            slot.ContextMenuStrip.Items(0).PerformClick()
-            Assert.Null(slot.BackgroundImage)
-        Next
+        AssertDeleteClears(Slots)
     End Sub
 
     <Fact>

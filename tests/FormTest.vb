@@ -92,11 +92,20 @@ Public MustInherit Class FormTest
         Assert.Equal(Color.Red.ToArgb(), image.GetPixel(0, 0).ToArgb())
     End Sub
 
+    ''' <summary>Clicks Delete in each slot's menu, and asserts that it clears the slot.</summary>
+    Protected Shared Sub AssertDeleteClears(ByVal ParamArray slots As Panel())
+        For Each slot In slots
+            slot.ContextMenuStrip.Items(0).PerformClick()
+            Assert.Null(slot.BackgroundImage)
+        Next
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Clock.Stop()
         Steps.Clear()
         For Each openForm In Application.OpenForms.Cast(Of Form)().ToList()
             openForm.Close()
         Next
+        Directory.Delete(Folder, True)
     End Sub
 End Class

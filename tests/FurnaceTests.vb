@@ -32,10 +32,7 @@ Public Class FurnaceTests
         AssertItem(Furnace.pnlTwo, 48)
         AssertItem(Furnace.pnlResult, 48)
 
-        For Each slot In {Furnace.pnlOne, Furnace.pnlTwo, Furnace.pnlResult}
-            slot.ContextMenuStrip.Items(0).PerformClick()
-            Assert.Null(slot.BackgroundImage)
-        Next
+        AssertDeleteClears(Furnace.pnlOne, Furnace.pnlTwo, Furnace.pnlResult)
     End Sub
 
     <Fact>

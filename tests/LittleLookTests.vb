@@ -31,10 +31,7 @@ Public Class LittleLookTests
             AssertItem(slot, 32)
         Next
 
-        For Each slot In slots
-            slot.ContextMenuStrip.Items(0).PerformClick()
-            Assert.Null(slot.BackgroundImage)
-        Next
+        AssertDeleteClears(slots)
     End Sub
 
     <Fact>
