@@ -13,12 +13,19 @@ Public MustInherit Class FormTest
     Private Shared WithEvents Clock As New Timer With {.Interval = 200}
     Private Shared Seen As Form
 
-    Protected ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    ''' <summary>
+    ''' One folder for every run: Mono's file dialog opens in the folder it last used, and shows an
+    ''' error first when that folder is gone.
+    ''' </summary>
+    Protected ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "MinecraftRecipeCreator.Tests")
     ''' <summary>A 16x16 item whose pixels alternate red and blue.</summary>
     Protected ReadOnly Item As String = Path.Combine(Folder, "item.png")
 
     Protected Sub New()
         Directory.CreateDirectory(Folder)
+        For Each file In Directory.GetFiles(Folder)
+            IO.File.Delete(file)
+        Next
         Using bmp As New Bitmap(16, 16)
             For x = 0 To 15
                 For y = 0 To 15
@@ -106,6 +113,5 @@ Public MustInherit Class FormTest
         For Each openForm In Application.OpenForms.Cast(Of Form)().ToList()
             openForm.Close()
         Next
-        Directory.Delete(Folder, True)
     End Sub
 End Class
