@@ -10,12 +10,6 @@ Public Class CraftingTableTests
         Main.Show()
     End Sub
 
-    Private ReadOnly Property Slots As Panel()
-        Get
-            Return {Main.pnlOne, Main.pnlTwo, Main.pnlThree, Main.pnlFour, Main.pnlFive, Main.pnlSix, Main.pnlSeven, Main.pnlEight, Main.pnlNine, Main.pnlResult}
-        End Get
-    End Property
-
     <Fact>
     Public Sub J1_StartOpensTheCraftingTableAndEndsWithTheLastWindow()
         Main.Close()
@@ -86,10 +80,11 @@ Public Class CraftingTableTests
 
     <Fact>
     Public Sub J4_DeleteClearsEachSlot()
-        For Each slot In Slots
+        Dim slots = {Main.pnlOne, Main.pnlTwo, Main.pnlThree, Main.pnlFour, Main.pnlFive, Main.pnlSix, Main.pnlSeven, Main.pnlEight, Main.pnlNine, Main.pnlResult}
+        For Each slot In slots
             Drop(slot, Item)
         Next
-        AssertDeleteClears(Slots)
+        AssertDeleteClears(slots)
     End Sub
 
     <Fact>
