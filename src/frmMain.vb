@@ -226,7 +226,7 @@ Public Class frmMain
     Private Sub numItemCount_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numItemCount.ValueChanged
         ' The spinner's range is 1 to 64, and a count of 1 shows no number.
         If numItemCount.Value <> 1 Then
-            Dim pfc As New PrivateFontCollection()
+            Static pfc As New PrivateFontCollection()
             ' The font file is given as a relative path, so it is resolved against the current
             ' working directory.
             pfc.AddFontFile("minecraft_font.ttf")

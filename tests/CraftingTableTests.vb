@@ -105,6 +105,14 @@ Public Class CraftingTableTests
         Assert.Equal(text, Main.lblGray.Text)
         Assert.Equal(text, Main.lblWhite.Text)
         Assert.NotEqual(SystemFonts.DefaultFont.Name, Main.lblWhite.Font.Name)
+
+        ' The count's font must outlive a collection while the labels still draw with it.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+        Using slot As New Bitmap(48, 48)
+            Main.pnlResult.DrawToBitmap(slot, New Rectangle(0, 0, 48, 48))
+            Main.DrawChildrenToBitmap(Main.pnlResult, slot, Point.Empty)
+        End Using
     End Sub
 
     <Fact>
