@@ -22,12 +22,15 @@ Public Class frmFurnace
         frmSetSize.nudWidth.Value = picFurnace.Width
 
         If frmSetSize.ShowDialog() = DialogResult.OK Then
-            tmpImage = frmMain.ResizeImage(tmpImage, frmSetSize.nudWidth.Value, frmSetSize.nudHeight.Value)
+            Dim captured As Image = tmpImage
+            tmpImage = frmMain.ResizeImage(captured, frmSetSize.nudWidth.Value, frmSetSize.nudHeight.Value)
+            captured.Dispose()
 
             If frmMain.sfdImg.ShowDialog() = DialogResult.OK Then
-                tmpImage.Save(frmMain.sfdImg.FileName)
+                tmpImage.Save(frmMain.sfdImg.FileName, frmMain.ImageFormatOf(frmMain.sfdImg.FileName))
             End If
         End If
+        tmpImage.Dispose()
     End Sub
 
     Private Sub tsmiCraftingTable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmiCraftingTable.Click
@@ -98,6 +101,7 @@ Public Class frmFurnace
                     ' In the 96x96 result panel, Center layout leaves a 24-pixel margin around a
                     ' 48x48 image.
                     tmpImage = frmMain.ResizeImage(tmp, 48, 48)
+                    tmp.Dispose()
 
                     If tmpImage IsNot Nothing Then
                         pnl.BackgroundImage = tmpImage

@@ -42,8 +42,9 @@ Public Class frmLittleLook
         picCrafingTable.DrawToBitmap(img, picCrafingTable.DisplayRectangle)
         frmMain.DrawChildrenToBitmap(picCrafingTable, img, Point.Empty)
         If frmMain.sfdImg.ShowDialog = Windows.Forms.DialogResult.OK Then
-            img.Save(frmMain.sfdImg.FileName)
+            img.Save(frmMain.sfdImg.FileName, frmMain.ImageFormatOf(frmMain.sfdImg.FileName))
         End If
+        img.Dispose()
     End Sub
 
     Private Sub tsmiDelete1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmiDelete1.Click

@@ -43,11 +43,37 @@ Public Class frmMain
         Dim TempImage As Image
 
         If ofdImg.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            TempImage = Image.FromFile(ofdImg.FileName)
-            Return ResizeImage(TempImage, width, height)
+            ' A file that is not an image gives Nothing; the opened file is released once resized.
+            Try
+                TempImage = Image.FromFile(ofdImg.FileName)
+                Using TempImage
+                    Return ResizeImage(TempImage, width, height)
+                End Using
+            Catch ex As Exception
+
+            End Try
         End If
 
         Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' The format to save a file in, from its extension. GDI+ has no WMF encoder, so WMF and any
+    ''' other extension give PNG.
+    ''' </summary>
+    ''' <param name="fileName">The name of the file to save.</param>
+    ''' <returns>The format that the extension names.</returns>
+    Public Function ImageFormatOf(ByVal fileName As String) As Imaging.ImageFormat
+        Select Case Path.GetExtension(fileName).ToLower()
+            Case ".gif"
+                Return Imaging.ImageFormat.Gif
+            Case ".jpg", ".jpeg"
+                Return Imaging.ImageFormat.Jpeg
+            Case ".bmp"
+                Return Imaging.ImageFormat.Bmp
+            Case Else
+                Return Imaging.ImageFormat.Png
+        End Select
     End Function
 
     ''' <summary>
@@ -132,14 +158,15 @@ Public Class frmMain
             ResolutionY = frmSetSize.nudHeight.Value
 
             ' Width and height are taken independently, so the aspect ratio is not kept.
-            Answer = ResizeImage(Answer, ResolutionX, ResolutionY)
+            Dim Captured As Image = Answer
+            Answer = ResizeImage(Captured, ResolutionX, ResolutionY)
+            Captured.Dispose()
 
             If sfdImg.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                ' Save with only a file name does not take its encoder from the extension chosen
-                ' in the filter.
-                Answer.Save(sfdImg.FileName)
+                Answer.Save(sfdImg.FileName, ImageFormatOf(sfdImg.FileName))
             End If
         End If
+        Answer.Dispose()
     End Sub
 
 #End Region
@@ -296,6 +323,7 @@ Public Class frmMain
                 If File.Exists(DroppedData) Then
                     TmpImage = Image.FromFile(DroppedData)
                     ResizedImage = ResizeImage(TmpImage, 48, 48)
+                    TmpImage.Dispose()
 
                     If Not ResizedImage Is Nothing Then
                         clicked.BackgroundImage = ResizedImage

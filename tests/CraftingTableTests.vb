@@ -38,8 +38,10 @@ Public Class CraftingTableTests
     End Sub
 
     <Fact>
-    Public Sub J2_ClickPutsTheItemScaledNearestNeighbourAndCancelKeepsIt()
-        Answer(Choose(Item), AddressOf Cancel)
+    Public Sub J2_ClickPutsTheItemScaledNearestNeighbourAndCancelOrATextKeepsIt()
+        Dim text = Path.Combine(Folder, "note.png")
+        File.WriteAllText(text, "not an image")
+        Answer(Choose(Item), AddressOf Cancel, Choose(text))
         Raise(Main.pnlOne, "Click", EventArgs.Empty)
         ' Each of the 16 pixels becomes a 3x3 block of the same colour.
         Dim slot As Bitmap = Main.pnlOne.BackgroundImage
@@ -51,6 +53,8 @@ Public Class CraftingTableTests
             Next
         End Using
 
+        Raise(Main.pnlOne, "Click", EventArgs.Empty)
+        Assert.Same(slot, Main.pnlOne.BackgroundImage)
         Raise(Main.pnlOne, "Click", EventArgs.Empty)
         Assert.Same(slot, Main.pnlOne.BackgroundImage)
     End Sub
