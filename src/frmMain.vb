@@ -34,11 +34,11 @@ Public Class frmMain
     End Function
 
     ''' <summary>
-    ''' TASK: Open an Image and resize it.
+    ''' Open an Image and resize it.
     ''' </summary>
     ''' <param name="width">The width of the new Image.</param>
     ''' <param name="height">The height of the new Image.</param>
-    ''' <returns>The Opened and resized image, or NULL when there was an error or nothing was seleced.</returns>
+    ''' <returns>The Opened and resized image, or Nothing when there was an error or nothing was selected.</returns>
     Public Function OpenImageWithSize(ByVal width As Integer, ByVal height As Integer) As Image
         Dim TempImage As Image
 
@@ -92,7 +92,7 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' TASK: Set the background to nothing.
+    ''' Set the background to nothing.
     ''' </summary>
     ''' <param name="panel">The panel to remove the background from.</param>
     Public Sub SetBackgroundNull(ByVal panel As Panel)
